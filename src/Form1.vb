@@ -12,6 +12,19 @@ Partial Public Class Form1
     ''' </summary>
     Dim LineValue() As String       'Zmienna do czytania danych z pliku
     Dim NumLines As Integer         'Zmienna do liczenia ilości linii w pliku
+    Dim FT_Handle As Integer        'Uchwyt otwartego urządzenia
+    Dim FT_Status As Integer        'Wynik ostatniego wywołania sterownika
+    Dim ByteRead As Byte            'Odczytany stan portów
+    Dim ByteWrite As Byte           'Stan portów do zapisu
+    Dim BytesWritten As Integer
+    Dim FT_RxQ_Bytes As Integer
+    Dim FT_TxQ_Bytes As Integer
+    Dim FT_EventStatus As Integer
+    Dim Device_Found As Boolean     'Czy urządzenie zostało otwarte
+    Dim Current_time_short As String 'Aktualny czas "GG:MM"
+    Dim Single_START As Boolean     'Czy program z pliku jest uruchomiony
+    Dim single_loop_index As Integer 'Numer kroku programu, liczony od 0
+    Dim Byte_Write_temp As String   'Aktualny krok programu jako tekst
 
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
@@ -404,6 +417,28 @@ Partial Public Class Form1
             OvalShape17.FillColor = Color.Red
         End If
     End Sub
+    'Otwarcie urządzenia: asynchroniczny bit-bang, wszystkie 8 pinów jako wyjścia
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FT_Status = FT_Open(0, FT_Handle)
+        If FT_Status = FT_OK Then
+            FT_Status = FT_SetBitMode(FT_Handle, &HFF, 1)
+        End If
+        If FT_Status = FT_OK Then
+            Device_Found = True
+            ToolStripStatusLabel1.Text = "Połączony"
+            Timer3.Enabled = True
+        Else
+            Device_Found = False
+            ToolStripStatusLabel1.Text = "Nie połączony"
+            ErrorMessage("Nie znaleziono urządzenia")
+        End If
+    End Sub
+
+    'Zamykanie programu
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        Me.Close()
+    End Sub
+
     Private Sub ErrorMessage(ByVal info_string As String)
         MessageBox.Show(info_string, "Błąd", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
