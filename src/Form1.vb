@@ -417,6 +417,7 @@ Partial Public Class Form1
             OvalShape17.FillColor = Color.Red
         End If
     End Sub
+
     'Otwarcie urządzenia: asynchroniczny bit-bang, wszystkie 8 pinów jako wyjścia
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         FT_Status = FT_Open(0, FT_Handle)

@@ -2,8 +2,8 @@
 Public Class ManualTests
 
     ' Each relay: its button, its bit, its manual and its schedule indicator.
-    Private Shared Function Relays(form As Form1) As List(Of Tuple(Of Button, String, Microsoft.VisualBasic.PowerPacks.OvalShape, Microsoft.VisualBasic.PowerPacks.OvalShape))
-        Return New List(Of Tuple(Of Button, String, Microsoft.VisualBasic.PowerPacks.OvalShape, Microsoft.VisualBasic.PowerPacks.OvalShape)) From {
+    Private Shared Function Relays(form As Form1) As List(Of Tuple(Of Button, String, OvalShape, OvalShape))
+        Return New List(Of Tuple(Of Button, String, OvalShape, OvalShape)) From {
             Tuple.Create(form.Button1, "00000001", form.OvalShape1, form.OvalShape11),
             Tuple.Create(form.Button5, "00000010", form.OvalShape5, form.OvalShape14),
             Tuple.Create(form.Button7, "00000100", form.OvalShape7, form.OvalShape16),
@@ -14,7 +14,7 @@ Public Class ManualTests
             Tuple.Create(form.Button10, "10000000", form.OvalShape10, form.OvalShape17)}
     End Function
 
-    Friend Shared Function Indicators(form As Form1) As Color()
+    Private Shared Function Indicators(form As Form1) As Color()
         Return Relays(form).SelectMany(Function(r) {r.Item3.FillColor, r.Item4.FillColor}).ToArray()
     End Function
 

@@ -1,6 +1,5 @@
 ' Test helpers: the board file that the D2XX stand-in reads, and a user who answers the modal
 ' dialogs (message boxes and the file dialog) that block a test under Mono.
-Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' The main window's start, end and About window (jobs 1, 9, 10, 11, 12).
 Public Class WindowTests
 
