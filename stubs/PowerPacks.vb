@@ -1,7 +1,7 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks (not to be had here): only the members that
 ' Form1 uses. A ShapeContainer control holds its OvalShapes and paints each one as an ellipse
 ' filled with its FillColor; setting FillColor repaints the shape.
-Namespace Microsoft.VisualBasic.PowerPacks
+Namespace Global.Microsoft.VisualBasic.PowerPacks
 
     Public Class ShapeContainer
         Inherits System.Windows.Forms.UserControl
