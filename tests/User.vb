@@ -5,10 +5,10 @@
 
 Module User
 
-    ' Points the board stand-in at a new file holding these pins.
-    Function NewBoard(Optional pins As String = "00000000") As String
+    ' Points the board stand-in at a new file, all relays off.
+    Function NewBoard() As String
         Dim board As String = Path.GetTempFileName()
-        File.WriteAllText(board, pins)
+        File.WriteAllText(board, "00000000")
         Environment.SetEnvironmentVariable("FTD2XX_DEVICE", board)
         Return board
     End Function
