@@ -51,12 +51,16 @@ Public Class ScheduleTests
                 Tuple.Create(form.CheckBox3, form.TextBox16, form.TextBox15, "07:05", "08-00"),
                 Tuple.Create(form.CheckBox5, form.TextBox18, form.TextBox17, "ab:05", "08:00"),
                 Tuple.Create(form.CheckBox6, form.TextBox10, form.TextBox9, "24:00", "08:00"),
-                Tuple.Create(form.CheckBox7, form.TextBox20, form.TextBox19, "07:05", "08:60")}
+                Tuple.Create(form.CheckBox7, form.TextBox20, form.TextBox19, "07:05", "08:60"),
+                Tuple.Create(form.CheckBox1, form.TextBox5, form.TextBox8, "12:00", ""),
+                Tuple.Create(form.CheckBox4, form.TextBox7, form.TextBox6, "12:00", ""),
+                Tuple.Create(form.CheckBox6, form.TextBox10, form.TextBox9, "12:00", ""),
+                Tuple.Create(form.CheckBox8, form.TextBox12, form.TextBox11, "12:00", "")}
                 bad.Item2.Text = bad.Item4
                 bad.Item3.Text = bad.Item5
                 bad.Item1.Checked = True
                 Assert.False(bad.Item1.Checked, bad.Item4 & " " & bad.Item5)
-                Assert.False(bad.Item2.ReadOnly)
+                Assert.False(bad.Item2.ReadOnly Or bad.Item3.ReadOnly)
             Next
         End Using
     End Sub
