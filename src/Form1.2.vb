@@ -219,7 +219,7 @@ Partial Public Class Form1
             ' Both times must be exactly five characters with a colon at index 2, e.g. "07:05". A
             ' single-digit hour such as "7:05" is rejected.
             If (TextBox5.Text.Length = 5 And TextBox8.Text.Length = 5) AndAlso (TextBox5.Text.Substring(2, 1) = ":" And TextBox8.Text.Substring(2, 1) = ":") Then
-                If IsNumeric(TextBox5.Text.Substring(0, 2)) = True And IsNumeric(TextBox5.Text.Substring(3, 2)) = True And IsNumeric(TextBox8.Text.Substring(0, 2)) = True And IsNumeric(TextBox8.Text.Substring(3, 2)) = True Then
+                If TextBox5.Text.Substring(0, 2) Like "##" And TextBox5.Text.Substring(3, 2) Like "##" And TextBox8.Text.Substring(0, 2) Like "##" And TextBox8.Text.Substring(3, 2) Like "##" Then
                     ' The hour must be 00 to 23 and the minute 00 to 59. The values are parsed as
                     ' base 10.
                     If Convert.ToInt32(TextBox5.Text.Substring(0, 2), 10) < 24 And Convert.ToInt32(TextBox5.Text.Substring(3, 2), 10) < 60 And Convert.ToInt32(TextBox8.Text.Substring(0, 2), 10) < 24 And Convert.ToInt32(TextBox8.Text.Substring(3, 2), 10) < 60 Then
@@ -259,7 +259,7 @@ Partial Public Class Form1
 
         If CheckBox4.Checked = True Then
             If (TextBox7.Text.Length = 5 And TextBox6.Text.Length = 5) AndAlso (TextBox7.Text.Substring(2, 1) = ":" And TextBox6.Text.Substring(2, 1) = ":") Then
-                If IsNumeric(TextBox7.Text.Substring(0, 2)) = True And IsNumeric(TextBox7.Text.Substring(3, 2)) = True And IsNumeric(TextBox6.Text.Substring(0, 2)) = True And IsNumeric(TextBox6.Text.Substring(3, 2)) = True Then
+                If TextBox7.Text.Substring(0, 2) Like "##" And TextBox7.Text.Substring(3, 2) Like "##" And TextBox6.Text.Substring(0, 2) Like "##" And TextBox6.Text.Substring(3, 2) Like "##" Then
                     If Convert.ToInt32(TextBox7.Text.Substring(0, 2), 10) < 24 And Convert.ToInt32(TextBox7.Text.Substring(3, 2), 10) < 60 And Convert.ToInt32(TextBox6.Text.Substring(0, 2), 10) < 24 And Convert.ToInt32(TextBox6.Text.Substring(3, 2), 10) < 60 Then
                         TextBox7.ReadOnly = True
                         TextBox6.ReadOnly = True
@@ -293,7 +293,7 @@ Partial Public Class Form1
 
         If CheckBox6.Checked = True Then
             If (TextBox10.Text.Length = 5 And TextBox9.Text.Length = 5) AndAlso (TextBox10.Text.Substring(2, 1) = ":" And TextBox9.Text.Substring(2, 1) = ":") Then
-                If IsNumeric(TextBox10.Text.Substring(0, 2)) = True And IsNumeric(TextBox10.Text.Substring(3, 2)) = True And IsNumeric(TextBox9.Text.Substring(0, 2)) = True And IsNumeric(TextBox9.Text.Substring(3, 2)) = True Then
+                If TextBox10.Text.Substring(0, 2) Like "##" And TextBox10.Text.Substring(3, 2) Like "##" And TextBox9.Text.Substring(0, 2) Like "##" And TextBox9.Text.Substring(3, 2) Like "##" Then
                     If Convert.ToInt32(TextBox10.Text.Substring(0, 2), 10) < 24 And Convert.ToInt32(TextBox10.Text.Substring(3, 2), 10) < 60 And Convert.ToInt32(TextBox9.Text.Substring(0, 2), 10) < 24 And Convert.ToInt32(TextBox9.Text.Substring(3, 2), 10) < 60 Then
                         TextBox10.ReadOnly = True
                         TextBox9.ReadOnly = True
@@ -326,7 +326,7 @@ Partial Public Class Form1
 
         If CheckBox8.Checked = True Then
             If (TextBox12.Text.Length = 5 And TextBox11.Text.Length = 5) AndAlso (TextBox12.Text.Substring(2, 1) = ":" And TextBox11.Text.Substring(2, 1) = ":") Then
-                If IsNumeric(TextBox12.Text.Substring(0, 2)) = True And IsNumeric(TextBox12.Text.Substring(3, 2)) = True And IsNumeric(TextBox11.Text.Substring(0, 2)) = True And IsNumeric(TextBox11.Text.Substring(3, 2)) = True Then
+                If TextBox12.Text.Substring(0, 2) Like "##" And TextBox12.Text.Substring(3, 2) Like "##" And TextBox11.Text.Substring(0, 2) Like "##" And TextBox11.Text.Substring(3, 2) Like "##" Then
                     If Convert.ToInt32(TextBox12.Text.Substring(0, 2), 10) < 24 And Convert.ToInt32(TextBox12.Text.Substring(3, 2), 10) < 60 And Convert.ToInt32(TextBox11.Text.Substring(0, 2), 10) < 24 And Convert.ToInt32(TextBox11.Text.Substring(3, 2), 10) < 60 Then
                         TextBox12.ReadOnly = True
                         TextBox11.ReadOnly = True

@@ -19,7 +19,7 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
             ' AndAlso keeps Substring(2, 1) from running on text shorter than three characters,
             ' where it would throw.
             If (TextBox14.Text.Length = 5 And TextBox13.Text.Length = 5) AndAlso (TextBox14.Text.Substring(2, 1) = ":" And TextBox13.Text.Substring(2, 1) = ":") Then
-                If IsNumeric(TextBox14.Text.Substring(0, 2)) = True And IsNumeric(TextBox14.Text.Substring(3, 2)) = True And IsNumeric(TextBox13.Text.Substring(0, 2)) And IsNumeric(TextBox13.Text.Substring(3, 2)) = True Then
+                If TextBox14.Text.Substring(0, 2) Like "##" And TextBox14.Text.Substring(3, 2) Like "##" And TextBox13.Text.Substring(0, 2) Like "##" And TextBox13.Text.Substring(3, 2) Like "##" Then
                     If (Convert.ToInt32(TextBox14.Text.Substring(0, 2), 10) < 24) And (Convert.ToInt32(TextBox14.Text.Substring(3, 2), 10) < 60) And (Convert.ToInt32(TextBox13.Text.Substring(0, 2), 10) < 24) And (Convert.ToInt32(TextBox13.Text.Substring(3, 2), 10) < 60) Then
                         TextBox14.ReadOnly = True
                         TextBox13.ReadOnly = True
@@ -62,7 +62,7 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
 
         If CheckBox3.Checked = True Then
             If (TextBox16.Text.Length = 5 And TextBox15.Text.Length = 5) AndAlso (TextBox16.Text.Substring(2, 1) = ":" And TextBox15.Text.Substring(2, 1) = ":") Then
-                If IsNumeric(TextBox16.Text.Substring(0, 2)) = True And IsNumeric(TextBox16.Text.Substring(3, 2)) = True And IsNumeric(TextBox15.Text.Substring(0, 2)) = True And IsNumeric(TextBox15.Text.Substring(3, 2)) = True Then
+                If TextBox16.Text.Substring(0, 2) Like "##" And TextBox16.Text.Substring(3, 2) Like "##" And TextBox15.Text.Substring(0, 2) Like "##" And TextBox15.Text.Substring(3, 2) Like "##" Then
                     If (Convert.ToInt32(TextBox16.Text.Substring(0, 2), 10) < 24) And (Convert.ToInt32(TextBox16.Text.Substring(3, 2), 10) < 60) And (Convert.ToInt32(TextBox15.Text.Substring(0, 2), 10) < 24) And (Convert.ToInt32(TextBox15.Text.Substring(3, 2), 10) < 60) Then
                         TextBox15.ReadOnly = True
                         TextBox16.ReadOnly = True
@@ -100,7 +100,7 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
 
         If CheckBox5.Checked = True Then
             If (TextBox18.Text.Length = 5 And TextBox17.Text.Length = 5) AndAlso (TextBox18.Text.Substring(2, 1) = ":" And TextBox17.Text.Substring(2, 1) = ":") Then
-                If IsNumeric(TextBox18.Text.Substring(0, 2)) = True And IsNumeric(TextBox18.Text.Substring(3, 2)) = True And IsNumeric(TextBox17.Text.Substring(0, 2)) = True And IsNumeric(TextBox17.Text.Substring(3, 2)) = True Then
+                If TextBox18.Text.Substring(0, 2) Like "##" And TextBox18.Text.Substring(3, 2) Like "##" And TextBox17.Text.Substring(0, 2) Like "##" And TextBox17.Text.Substring(3, 2) Like "##" Then
                     If (Convert.ToInt32(TextBox18.Text.Substring(0, 2), 10) < 24) And (Convert.ToInt32(TextBox18.Text.Substring(3, 2), 10) < 60) And (Convert.ToInt32(TextBox17.Text.Substring(0, 2), 10) < 24) And (Convert.ToInt32(TextBox17.Text.Substring(3, 2), 10) < 60) Then
                         TextBox18.ReadOnly = True
                         TextBox17.ReadOnly = True
@@ -137,7 +137,7 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
 
         If CheckBox7.Checked = True Then
             If (TextBox20.Text.Length = 5 And TextBox19.Text.Length = 5) AndAlso (TextBox20.Text.Substring(2, 1) = ":" And TextBox19.Text.Substring(2, 1) = ":") Then
-                If IsNumeric(TextBox20.Text.Substring(0, 2)) = True And IsNumeric(TextBox20.Text.Substring(3, 2)) = True And IsNumeric(TextBox19.Text.Substring(0, 2)) = True And IsNumeric(TextBox19.Text.Substring(3, 2)) = True Then
+                If TextBox20.Text.Substring(0, 2) Like "##" And TextBox20.Text.Substring(3, 2) Like "##" And TextBox19.Text.Substring(0, 2) Like "##" And TextBox19.Text.Substring(3, 2) Like "##" Then
                     If (Convert.ToInt32(TextBox20.Text.Substring(0, 2), 10) < 24) And (Convert.ToInt32(TextBox20.Text.Substring(3, 2), 10) < 60) And (Convert.ToInt32(TextBox19.Text.Substring(0, 2), 10) < 24) And (Convert.ToInt32(TextBox19.Text.Substring(3, 2), 10) < 60) Then
                         TextBox20.ReadOnly = True
                         TextBox19.ReadOnly = True
@@ -168,9 +168,9 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
     'Obsluga TabControl1 -----------------OK------------V1.03---------------------
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         FT_Status = FT_GetBitMode(FT_Handle, ByteRead) 'aktualny stan portów
-        ' The reset runs only when some relay is on. With all bits zero, the sequence state,
-        ' labels and checkboxes are left as they are.
-        If ByteRead <> 0 Then 'jesli któryś jest zapalony to gasimy caly 
+        ' The reset runs when some relay is on or a program is running or paused. Otherwise the
+        ' sequence state, labels and checkboxes are left as they are.
+        If ByteRead <> 0 Or Single_START = True Then 'jesli któryś jest zapalony to gasimy caly 
             Single_START = False
             Timer2.Enabled = False
 
@@ -262,8 +262,7 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
             ' counted from 1: index 0 shows 1.
             Label43.Text = single_loop_index + 1.ToString()
             Byte_Write_temp = LineValue(single_loop_index + 2).ToString()
-            ' Each of the first eight characters goes to its own label. A step line shorter than
-            ' eight characters throws here.
+            ' Each of the eight characters goes to its own label.
             Label44.Text = Byte_Write_temp.ToString.Substring(0, 1)
             Label45.Text = Byte_Write_temp.ToString.Substring(1, 1)
             Label46.Text = Byte_Write_temp.ToString.Substring(2, 1)

@@ -56,11 +56,11 @@ Partial Public Class Form1
             NumLines = System.IO.File.ReadAllLines(OpenFileDialog1.FileName).Length 'Sprawdzenie ilości linii odczytanych z pliku
             ' AndAlso tests NumLines first, so an empty file fails here instead of indexing past
             ' the end of LineValue.
-            If NumLines > 0 AndAlso IsNumeric(LineValue(0)) Then         'Sprawdzenie czy pierwszy wiersz w pliku jest wartością liczbową
+            If NumLines > 0 AndAlso Integer.TryParse(LineValue(0), Nothing) Then         'Sprawdzenie czy pierwszy wiersz w pliku jest wartością liczbową
                 ' Math.Max keeps Interval at 1 or more before the clamp, since a Windows Forms
                 ' timer rejects values below 1. With the two checks below, the step time always
                 ' ends in 250..60000 ms: "100" gives 250 and "90000" gives 60000.
-                Timer2.Interval = Math.Max(Convert.ToInt32(LineValue(0), 10), 1)
+                Timer2.Interval = Math.Max(Integer.Parse(LineValue(0)), 1)
                 If Timer2.Interval < 250 Then
                     Timer2.Interval = 250
                 End If
@@ -92,7 +92,7 @@ Partial Public Class Form1
             ' Steps start at index 2, after the step time and the mode line. A file with only
             ' those two lines passes with zero steps and still enables Button15.
             For i As Integer = 2 To NumLines - 1                    'Pozostałe linie nie zawierające stałych sprawdzanie czy są liczbowe
-                If Not IsNumeric(LineValue(i)) Then
+                If Not LineValue(i) Like "[01][01][01][01][01][01][01][01]" Then
                     Button15.Enabled = False
                     Label36.Text = "Błąd - plik nie został odczytany poprawnie"
                     MessageBox.Show("Błąd w programie. Linia nr:" & i + 1, "Błąd", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -76,6 +76,10 @@ Public Class ProgramTests
             Assert.Equal("00000000", StepShown(form))
             Assert.Equal("---", form.Label43.Text)
             Assert.Equal("PAUZA", form.Button13.Text)
+            form.Button15.PerformClick()
+            Assert.Equal({"Przekaźniki PK1 - PK8 zostały wyzerowane"}, Answering(Sub() form.TabControl1.SelectedIndex = 0))
+            Assert.False(form.Timer2.Enabled)
+            Assert.True(form.Button15.Enabled)
         End Using
     End Sub
 
@@ -91,6 +95,7 @@ Public Class ProgramTests
             Assert.True(form.Button15.Enabled)
 
             Assert.Equal({"Zła wartość stałej CZAS."}, Load(form, ProgramFile("abc", "SINGLE", "00000001")))
+            Assert.Equal({"Zła wartość stałej CZAS."}, Load(form, ProgramFile("1,5", "SINGLE", "00000001")))
             Assert.Equal("---", form.Label29.Text)
             Assert.False(form.Button15.Enabled)
 
@@ -100,6 +105,7 @@ Public Class ProgramTests
             Assert.False(form.Button15.Enabled)
 
             Assert.Equal({"Błąd w programie. Linia nr:4"}, Load(form, ProgramFile("1000", "LOOP", "00000001", "0000x001")))
+            Assert.Equal({"Błąd w programie. Linia nr:3"}, Load(form, ProgramFile("1000", "LOOP", "0000001")))
             Assert.Equal("Błąd - plik nie został odczytany poprawnie", form.Label36.Text)
             Assert.False(form.Button15.Enabled)
 

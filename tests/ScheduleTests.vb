@@ -52,6 +52,8 @@ Public Class ScheduleTests
                 Tuple.Create(form.CheckBox5, form.TextBox18, form.TextBox17, "ab:05", "08:00"),
                 Tuple.Create(form.CheckBox6, form.TextBox10, form.TextBox9, "24:00", "08:00"),
                 Tuple.Create(form.CheckBox7, form.TextBox20, form.TextBox19, "07:05", "08:60"),
+                Tuple.Create(form.CheckBox2, form.TextBox14, form.TextBox13, "-1:30", "08:00"),
+                Tuple.Create(form.CheckBox4, form.TextBox7, form.TextBox6, "07:05", "1,:30"),
                 Tuple.Create(form.CheckBox1, form.TextBox5, form.TextBox8, "12:00", ""),
                 Tuple.Create(form.CheckBox4, form.TextBox7, form.TextBox6, "12:00", ""),
                 Tuple.Create(form.CheckBox6, form.TextBox10, form.TextBox9, "12:00", ""),
