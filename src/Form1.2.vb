@@ -24,7 +24,7 @@ Partial Public Class Form1
             ' The times are compared as text, so they match only in the exact "HH:mm" form.
             ' Identical on and off times are ignored, because otherwise the channel would flip on
             ' and off within the same minute.
-            If TextBox5.Text.ToString = Current_time_short And OvalShape11.FillColor = Color.Red And TextBox5.Text <> TextBox8.Text Then
+            If TextBox5.Text = Current_time_short And OvalShape11.FillColor = Color.Red And TextBox5.Text <> TextBox8.Text Then
                 ' Channel bit 0. For example, &H0C Or &H1 = &H0D, and the other seven bits are
                 ' left as read.
                 ByteWrite = ByteRead Or &H1
@@ -40,7 +40,7 @@ Partial Public Class Form1
 
             ' This uses the byte read above. Because the on and off times differ, at most one of
             ' the two branches can fire on a tick.
-            If TextBox8.Text.ToString = Current_time_short And OvalShape11.FillColor = Color.LawnGreen And TextBox5.Text <> TextBox8.Text Then
+            If TextBox8.Text = Current_time_short And OvalShape11.FillColor = Color.LawnGreen And TextBox5.Text <> TextBox8.Text Then
                 ' &HFE clears only bit 0. For example, &H0D And &HFE = &H0C.
                 ByteWrite = ByteRead And &HFE
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
@@ -56,7 +56,7 @@ Partial Public Class Form1
             FT_Status = FT_GetBitMode(FT_Handle, ByteRead)
             If FT_Status <> FT_OK Then Exit Sub
 
-            If TextBox7.Text.ToString = Current_time_short And OvalShape14.FillColor = Color.Red And TextBox7.Text <> TextBox6.Text Then
+            If TextBox7.Text = Current_time_short And OvalShape14.FillColor = Color.Red And TextBox7.Text <> TextBox6.Text Then
                 ByteWrite = ByteRead Or &H2
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -64,7 +64,7 @@ Partial Public Class Form1
                 OvalShape5.FillColor = Color.LawnGreen
             End If
 
-            If TextBox6.Text.ToString = Current_time_short And OvalShape14.FillColor = Color.LawnGreen And TextBox7.Text <> TextBox6.Text Then
+            If TextBox6.Text = Current_time_short And OvalShape14.FillColor = Color.LawnGreen And TextBox7.Text <> TextBox6.Text Then
                 ByteWrite = ByteRead And &HFD
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -77,7 +77,7 @@ Partial Public Class Form1
             FT_Status = FT_GetBitMode(FT_Handle, ByteRead)
             If FT_Status <> FT_OK Then Exit Sub
 
-            If TextBox10.Text.ToString = Current_time_short And OvalShape16.FillColor = Color.Red And TextBox10.Text <> TextBox9.Text Then
+            If TextBox10.Text = Current_time_short And OvalShape16.FillColor = Color.Red And TextBox10.Text <> TextBox9.Text Then
                 ByteWrite = ByteRead Or &H4
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -85,7 +85,7 @@ Partial Public Class Form1
                 OvalShape7.FillColor = Color.LawnGreen
             End If
 
-            If TextBox9.Text.ToString = Current_time_short And OvalShape16.FillColor = Color.LawnGreen And TextBox10.Text <> TextBox9.Text Then
+            If TextBox9.Text = Current_time_short And OvalShape16.FillColor = Color.LawnGreen And TextBox10.Text <> TextBox9.Text Then
                 ByteWrite = ByteRead And &HFB
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -98,7 +98,7 @@ Partial Public Class Form1
             FT_Status = FT_GetBitMode(FT_Handle, ByteRead)
             If FT_Status <> FT_OK Then Exit Sub
 
-            If TextBox12.Text.ToString = Current_time_short And OvalShape18.FillColor = Color.Red And TextBox12.Text <> TextBox11.Text Then
+            If TextBox12.Text = Current_time_short And OvalShape18.FillColor = Color.Red And TextBox12.Text <> TextBox11.Text Then
                 ByteWrite = ByteRead Or &H8
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -106,7 +106,7 @@ Partial Public Class Form1
                 OvalShape9.FillColor = Color.LawnGreen
             End If
 
-            If TextBox11.Text.ToString = Current_time_short And OvalShape18.FillColor = Color.LawnGreen And TextBox12.Text <> TextBox11.Text Then
+            If TextBox11.Text = Current_time_short And OvalShape18.FillColor = Color.LawnGreen And TextBox12.Text <> TextBox11.Text Then
                 ByteWrite = ByteRead And &HF7
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -121,14 +121,14 @@ Partial Public Class Form1
             FT_Status = FT_GetBitMode(FT_Handle, ByteRead)
             If FT_Status <> FT_OK Then Exit Sub
 
-            If TextBox14.Text.ToString = Current_time_short And OvalShape12.FillColor = Color.Red And TextBox14.Text <> TextBox13.Text Then
+            If TextBox14.Text = Current_time_short And OvalShape12.FillColor = Color.Red And TextBox14.Text <> TextBox13.Text Then
                 ByteWrite = ByteRead Or &H10
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
                 OvalShape12.FillColor = Color.LawnGreen
                 OvalShape4.FillColor = Color.LawnGreen
             End If
-            If TextBox13.Text.ToString = Current_time_short And OvalShape12.FillColor = Color.LawnGreen And TextBox14.Text <> TextBox13.Text Then
+            If TextBox13.Text = Current_time_short And OvalShape12.FillColor = Color.LawnGreen And TextBox14.Text <> TextBox13.Text Then
                 ByteWrite = ByteRead And &HEF
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -141,7 +141,7 @@ Partial Public Class Form1
             FT_Status = FT_GetBitMode(FT_Handle, ByteRead)
             If FT_Status <> FT_OK Then Exit Sub
 
-            If TextBox16.Text.ToString = Current_time_short And OvalShape13.FillColor = Color.Red And TextBox16.Text <> TextBox15.Text Then
+            If TextBox16.Text = Current_time_short And OvalShape13.FillColor = Color.Red And TextBox16.Text <> TextBox15.Text Then
                 ByteWrite = ByteRead Or &H20
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -149,7 +149,7 @@ Partial Public Class Form1
                 OvalShape6.FillColor = Color.LawnGreen
             End If
 
-            If TextBox15.Text.ToString = Current_time_short And OvalShape13.FillColor = Color.LawnGreen And TextBox16.Text <> TextBox15.Text Then
+            If TextBox15.Text = Current_time_short And OvalShape13.FillColor = Color.LawnGreen And TextBox16.Text <> TextBox15.Text Then
                 ByteWrite = ByteRead And &HDF
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -162,7 +162,7 @@ Partial Public Class Form1
             FT_Status = FT_GetBitMode(FT_Handle, ByteRead)
             If FT_Status <> FT_OK Then Exit Sub
 
-            If TextBox18.Text.ToString = Current_time_short And OvalShape15.FillColor = Color.Red And TextBox18.Text <> TextBox17.Text Then
+            If TextBox18.Text = Current_time_short And OvalShape15.FillColor = Color.Red And TextBox18.Text <> TextBox17.Text Then
                 ByteWrite = ByteRead Or &H40
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -170,7 +170,7 @@ Partial Public Class Form1
                 OvalShape8.FillColor = Color.LawnGreen
             End If
 
-            If TextBox17.Text.ToString = Current_time_short And OvalShape15.FillColor = Color.LawnGreen And TextBox18.Text <> TextBox17.Text Then
+            If TextBox17.Text = Current_time_short And OvalShape15.FillColor = Color.LawnGreen And TextBox18.Text <> TextBox17.Text Then
                 ByteWrite = ByteRead And &HBF
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -183,7 +183,7 @@ Partial Public Class Form1
             FT_Status = FT_GetBitMode(FT_Handle, ByteRead)
             If FT_Status <> FT_OK Then Exit Sub
 
-            If TextBox20.Text.ToString = Current_time_short And OvalShape17.FillColor = Color.Red And TextBox20.Text <> TextBox19.Text Then
+            If TextBox20.Text = Current_time_short And OvalShape17.FillColor = Color.Red And TextBox20.Text <> TextBox19.Text Then
                 ByteWrite = ByteRead Or &H80
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub
@@ -191,7 +191,7 @@ Partial Public Class Form1
                 OvalShape10.FillColor = Color.LawnGreen
             End If
 
-            If TextBox19.Text.ToString = Current_time_short And OvalShape17.FillColor = Color.LawnGreen And TextBox20.Text <> TextBox19.Text Then
+            If TextBox19.Text = Current_time_short And OvalShape17.FillColor = Color.LawnGreen And TextBox20.Text <> TextBox19.Text Then
                 ByteWrite = ByteRead And &H7F
                 FT_Status = FT_Write_Bytes(FT_Handle, ByteWrite, 1, BytesWritten)
                 If FT_Status <> FT_OK Then ErrorMessage("Błąd zapisu") : Exit Sub

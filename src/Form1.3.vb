@@ -258,19 +258,18 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
                 Exit Sub
             End If
 
-            ' An Integer plus a numeric string adds as numbers, so the label shows the step
-            ' counted from 1: index 0 shows 1.
-            Label43.Text = single_loop_index + 1.ToString()
-            Byte_Write_temp = LineValue(single_loop_index + 2).ToString()
+            ' The label shows the step counted from 1: index 0 shows 1.
+            Label43.Text = (single_loop_index + 1).ToString()
+            Byte_Write_temp = LineValue(single_loop_index + 2)
             ' Each of the eight characters goes to its own label.
-            Label44.Text = Byte_Write_temp.ToString.Substring(0, 1)
-            Label45.Text = Byte_Write_temp.ToString.Substring(1, 1)
-            Label46.Text = Byte_Write_temp.ToString.Substring(2, 1)
-            Label47.Text = Byte_Write_temp.ToString.Substring(3, 1)
-            Label48.Text = Byte_Write_temp.ToString.Substring(4, 1)
-            Label49.Text = Byte_Write_temp.ToString.Substring(5, 1)
-            Label50.Text = Byte_Write_temp.ToString.Substring(6, 1)
-            Label51.Text = Byte_Write_temp.ToString.Substring(7, 1)
+            Label44.Text = Byte_Write_temp.Substring(0, 1)
+            Label45.Text = Byte_Write_temp.Substring(1, 1)
+            Label46.Text = Byte_Write_temp.Substring(2, 1)
+            Label47.Text = Byte_Write_temp.Substring(3, 1)
+            Label48.Text = Byte_Write_temp.Substring(4, 1)
+            Label49.Text = Byte_Write_temp.Substring(5, 1)
+            Label50.Text = Byte_Write_temp.Substring(6, 1)
+            Label51.Text = Byte_Write_temp.Substring(7, 1)
             If single_loop_index + 2 < NumLines - 1 Then
                 single_loop_index = single_loop_index + 1
             Else
@@ -297,16 +296,16 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
                 Exit Sub
             End If
 
-            Label43.Text = single_loop_index + 1.ToString()
-            Byte_Write_temp = LineValue(single_loop_index + 2).ToString()
-            Label44.Text = Byte_Write_temp.ToString.Substring(0, 1)
-            Label45.Text = Byte_Write_temp.ToString.Substring(1, 1)
-            Label46.Text = Byte_Write_temp.ToString.Substring(2, 1)
-            Label47.Text = Byte_Write_temp.ToString.Substring(3, 1)
-            Label48.Text = Byte_Write_temp.ToString.Substring(4, 1)
-            Label49.Text = Byte_Write_temp.ToString.Substring(5, 1)
-            Label50.Text = Byte_Write_temp.ToString.Substring(6, 1)
-            Label51.Text = Byte_Write_temp.ToString.Substring(7, 1)
+            Label43.Text = (single_loop_index + 1).ToString()
+            Byte_Write_temp = LineValue(single_loop_index + 2)
+            Label44.Text = Byte_Write_temp.Substring(0, 1)
+            Label45.Text = Byte_Write_temp.Substring(1, 1)
+            Label46.Text = Byte_Write_temp.Substring(2, 1)
+            Label47.Text = Byte_Write_temp.Substring(3, 1)
+            Label48.Text = Byte_Write_temp.Substring(4, 1)
+            Label49.Text = Byte_Write_temp.Substring(5, 1)
+            Label50.Text = Byte_Write_temp.Substring(6, 1)
+            Label51.Text = Byte_Write_temp.Substring(7, 1)
             If single_loop_index + 2 < NumLines - 1 Then
                 single_loop_index = single_loop_index + 1
             Else
