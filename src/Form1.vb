@@ -53,7 +53,7 @@ Partial Public Class Form1
         OpenFileDialog1.FileName = " "
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             LineValue = System.IO.File.ReadAllLines(OpenFileDialog1.FileName) 'Przypisanie odczytanych lini z pliku do tablicy stringów
-            NumLines = System.IO.File.ReadAllLines(OpenFileDialog1.FileName).Length 'Sprawdzenie ilości linii odczytanych z pliku
+            NumLines = LineValue.Length 'Sprawdzenie ilości linii odczytanych z pliku
             ' AndAlso tests NumLines first, so an empty file fails here instead of indexing past
             ' the end of LineValue.
             If NumLines > 0 AndAlso Integer.TryParse(LineValue(0), Nothing) Then         'Sprawdzenie czy pierwszy wiersz w pliku jest wartością liczbową
@@ -176,7 +176,6 @@ Partial Public Class Form1
         OvalShape4.FillColor = Color.Red
         OvalShape6.FillColor = Color.Red
         OvalShape8.FillColor = Color.Red
-        OvalShape10.FillColor = Color.Red
         OvalShape10.FillColor = Color.Red
         OvalShape11.FillColor = Color.Red
         OvalShape14.FillColor = Color.Red
