@@ -3,7 +3,7 @@ Imports KPv103.My.Resources 'import biblioteki
 Partial Public Class Form1 'Dodawanie kodu do Formularza 1
     Inherits System.Windows.Forms.Form
 
-    'Obsluga checkboxów do sytwarzania opóźnienia -----------------OK------------V1.03---------------------
+    'Obsluga checkboxów do sytwarzania opóźnienia
     Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         ' Reads the current output byte so that only this relay's bit changes later. If the read
         ' fails the handler stops, so the fields are not locked and nothing is written.
@@ -50,9 +50,9 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
             OvalShape12.FillColor = System.Drawing.Color.Red
         End If
 
-    End Sub 'OK
+    End Sub
 
-    'Obsluga checkboxów do sytwarzania opóźnienia -----------------OK------------V1.03---------------------
+    'Obsluga checkboxów do sytwarzania opóźnienia
     Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         ' Same rules as CheckBox2, for TextBox16/TextBox15 and bit &H20.
         FT_Status = FT_GetBitMode(FT_Handle, ByteRead) 'aktualny stan portów
@@ -88,9 +88,9 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
             OvalShape13.FillColor = System.Drawing.Color.Red
         End If
 
-    End Sub 'OK
+    End Sub
 
-    'Obsluga checkboxów do sytwarzania opóźnienia -----------------OK------------V1.03---------------------
+    'Obsluga checkboxów do sytwarzania opóźnienia
     Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         ' Same rules as CheckBox2, for TextBox18/TextBox17 and bit &H40.
         FT_Status = FT_GetBitMode(FT_Handle, ByteRead) 'aktualny stan portów
@@ -125,9 +125,9 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
             OvalShape8.FillColor = System.Drawing.Color.Red
             OvalShape15.FillColor = System.Drawing.Color.Red
         End If
-    End Sub 'OK
+    End Sub
 
-    'Obsluga checkboxów do sytwarzania opóźnienia -----------------OK------------V1.03---------------------
+    'Obsluga checkboxów do sytwarzania opóźnienia
     Private Sub CheckBox7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox7.CheckedChanged
         ' Same rules as CheckBox2, for TextBox20/TextBox19 and bit &H80.
         FT_Status = FT_GetBitMode(FT_Handle, ByteRead) 'aktualny stan portów
@@ -163,9 +163,9 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
             OvalShape17.FillColor = System.Drawing.Color.Red
         End If
 
-    End Sub 'OK
+    End Sub
 
-    'Obsluga TabControl1 -----------------OK------------V1.03---------------------
+    'Obsluga TabControl1
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         FT_Status = FT_GetBitMode(FT_Handle, ByteRead) 'aktualny stan portów
         ' The reset runs when some relay is on or a program is running or paused. Otherwise the
@@ -240,9 +240,8 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
         Else
             Timer1.Enabled = False
         End If
-    End Sub 'OK
+    End Sub
 
-    'Te tiki sa spoko OK
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         'Obslga realizacji trybu konfigurowalnego
         If LineValue(1) = "SINGLE" And Single_START = True Then 'rozpoznanieprawidlowej komendy
@@ -314,9 +313,8 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
                 single_loop_index = 0
             End If
         End If
-    End Sub 'OK
+    End Sub
 
-    'Ta czesc jest spoko
     Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click
         Single_START = False
         Timer2.Enabled = False
@@ -347,9 +345,8 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
         Button16.Enabled = False
 
         Label43.Text = "---"
-    End Sub 'OK
+    End Sub
 
-    'Ta czesc jest spoko
     Private Sub Button15_Click(sender As System.Object, e As System.EventArgs) Handles Button15.Click
         ' Starting always begins again from the first step.
         single_loop_index = 0
@@ -362,7 +359,6 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
         Button16.Enabled = True
     End Sub
 
-    'Ta czesc jest spoko
     Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
         ' The caption holds the pause state and must match the "PAUZA" set by Button16 and the tab
         ' handler. Single_START stays True, so resuming continues at the same step.
@@ -373,9 +369,8 @@ Partial Public Class Form1 'Dodawanie kodu do Formularza 1
             Timer2.Enabled = True
             Button13.Text = "PAUZA"
         End If
-    End Sub 'OK
+    End Sub
 
-    'Ta czesc jest spoko
     Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
         Form2.Show()
     End Sub
